@@ -1,0 +1,3 @@
+Public Class SympathizeButton
+    Inherits Button
+End Class
