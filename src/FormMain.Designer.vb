@@ -431,6 +431,7 @@
         Me.MaximizeBox = False
         Me.Name = "FormMain"
         Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "罫助さん"
         Me.TopMost = True
         Me.tlpRulePad.ResumeLayout(False)

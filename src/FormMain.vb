@@ -32,6 +32,9 @@ Public Class FormMain
         }
 
     Private Sub FormMain_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' Mono raises Load again when Shown sets ShowInTaskbar and the handle is recreated.
+        If Me.tlpGridPad.Controls.Count > 0 Then Return
+
         ' The designed size becomes the minimum, so smaller restored bounds are enlarged.
         Me.MinimumSize = Me.Size '最小サイズを記録時のサイズに指定
 
