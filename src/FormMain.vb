@@ -106,12 +106,14 @@ Public Class FormMain
         Select Case e.CloseReason
             ' Other close reasons leave the file unchanged.
             Case CloseReason.UserClosing, CloseReason.WindowsShutDown
-                If Not Me.BootBounds.Equals(Me.Bounds) Then
+                ' A minimized or maximized pad saves the bounds it returns to when restored.
+                Dim rc As Rectangle = If(Me.WindowState = FormWindowState.Normal, Me.Bounds, Me.RestoreBounds)
+                If Not Me.BootBounds.Equals(rc) Then
                     Dim lst As New List(Of Byte)
-                    lst.AddRange(BitConverter.GetBytes(Me.Left))
-                    lst.AddRange(BitConverter.GetBytes(Me.Top))
-                    lst.AddRange(BitConverter.GetBytes(Me.Width))
-                    lst.AddRange(BitConverter.GetBytes(Me.Height))
+                    lst.AddRange(BitConverter.GetBytes(rc.Left))
+                    lst.AddRange(BitConverter.GetBytes(rc.Top))
+                    lst.AddRange(BitConverter.GetBytes(rc.Width))
+                    lst.AddRange(BitConverter.GetBytes(rc.Height))
                     Try
                         IO.File.WriteAllBytes(RESUME_FILE, lst.ToArray)
                     Catch ex As Exception

@@ -79,6 +79,12 @@ Public Class FormMainTests
         Assert.Equal(16, IO.File.ReadAllBytes("resume.dat").Length)
         Using f = ShowPad()
             Assert.Equal(moved, f.Bounds)
+            f.WindowState = FormWindowState.Maximized
+            WaitFor(Function() f.Width > moved.Width)
+            f.Close()
+        End Using
+        Using f = ShowPad()
+            Assert.Equal(moved, f.Bounds)
         End Using
     End Sub
 
