@@ -73,7 +73,7 @@ Public Class FormMain
         End With
         myI = Nothing
         With Me.ctmAbout.Items.Item(0)
-            .Font = New System.Drawing.Font(Me.ctmAbout.Items.Item(0).Font.Name, 12.0!, System.Drawing.FontStyle.Bold)
+            .Font = New System.Drawing.Font(.Font.Name, 12.0!, System.Drawing.FontStyle.Bold)
             .Image = Me.Icon.ToBitmap
             .ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         End With
